@@ -27,7 +27,11 @@ Partial Public Class Form1
         ' Both fields are escaped so an & or = the user types cannot split or add query
         ' parameters.
         strURL = "http://kakeibo.example/kakeiboze/kakemiru.php?userid=" + Uri.EscapeDataString(txtUserid.Text) + "&mailAd=" + Uri.EscapeDataString(txtMailAd.Text) + "&switch=" + strSwitch + "&cate=K"
-        System.Diagnostics.Process.Start(strURL)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", strURL)
+        Else
+            System.Diagnostics.Process.Start(strURL)
+        End If
 
 
     End Sub
